@@ -28,7 +28,7 @@ Public Class Form1
         Dim valueCalcBlue As Long = valueBlueA * 16 + valueBlueB
         ' Each slider runs 0 to 15, so A * 16 + B stays within 0 to 255, the range Color.FromArgb
         ' accepts; A = 12 and B = 8 give 200.
-        ColourOutput.BackColor = Color.FromArgb(CInt(valueCalcRed), CInt(valueCalcGreen), CInt(valueCalcBlue))
+        ColourOutput.BackColor = Color.FromArgb(valueCalcRed, valueCalcGreen, valueCalcBlue)
     End Sub
     Private Sub MakeHexValues(ByVal valueRedA As Integer, ByVal valueRedB As Integer, ByVal valueGreenA As Integer, ByVal valueGreenB As Integer, ByVal valueBlueA As Integer, ByVal valueBlueB As Integer)
         ' Hex gives a single digit below 16, so PadLeft keeps two: 10 becomes "A", shown as "0A".
